@@ -1,0 +1,15 @@
+Public NotInheritable Class AboutBox1
+
+    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The name, version and description are the ones the assembly states.
+        Me.Text = "About " & My.Application.Info.ProductName
+        LabelProductName.Text = My.Application.Info.ProductName
+        LabelVersion.Text = "Version " & My.Application.Info.Version.ToString
+        LabelDescription.Text = My.Application.Info.Description
+    End Sub
+
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
+        Me.Close()
+    End Sub
+
+End Class
