@@ -794,7 +794,7 @@ Partial Class CWBeacon
         '
         Me.SaveFD1.CreatePrompt = True
         Me.SaveFD1.DefaultExt = "txt"
-        Me.SaveFD1.Filter = """Text files (*.txt)|*.txt|All files (*.*)|*.*"""
+        Me.SaveFD1.Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
         '
         'PrintDialog1
         '
@@ -804,7 +804,7 @@ Partial Class CWBeacon
         '
         Me.SaveFD2.CreatePrompt = True
         Me.SaveFD2.DefaultExt = "txt"
-        Me.SaveFD2.Filter = """Text files (*.txt)|*.txt|All files (*.*)|*.*"""
+        Me.SaveFD2.Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
         '
         'CWBeacon
         '
