@@ -506,10 +506,8 @@ BinConvertTT:
             filestream.Dispose()
             Input.Text = TLMInput
             TLM0Input = TLMInput
+            Kiwi()
         End If
-        ' This runs even when the dialog is cancelled, and then steps through whatever text is
-        ' already loaded.
-        Kiwi()
 
     End Sub
 
@@ -827,19 +825,17 @@ BinConvertTT:
 
     Public Sub Kiwi()
 TOP0:
-        ' At least 21 characters leave 20 after the drop below, enough for the 19-character frame
-        ' read at TOP1 and for the four-character test.
-        If Len(TLMInput) < 21 Then
+        ' The frame read at TOP1 needs 19 characters.
+        If Len(TLMInput) < 19 Then
             MessageBox.Show("End Of TLM File Reached", "Load Result")
             GoTo KIWITT
         End If
-        ' A character is dropped before the "KIWI" test, so a frame already at the head is passed
-        ' over. This is what makes each call move on to the next frame.
+        If TLMInput.Substring(0, 4) = "KIWI" Then GoTo TOP1
+        ' No frame at the head: a character is dropped and the head is tested again.
         TLMInput = TLMInput.Remove(0, 1)
         ' Writing Input.Text raises Input_TextChanged. That handler sets TLMInput to the same text
         ' and, for 19 or more characters, slices the HexInput fields from the head.
         Input.Text = TLMInput
-        If TLMInput.Substring(0, 4) = "KIWI" Then GoTo TOP1
         GoTo TOP0
 
 TOP1:

@@ -104,9 +104,9 @@ Public Class CWBeaconTests
     End Sub
 
     <Fact>
-    Public Sub KiwiFindsTheFirstFrameAndStepTheNext()
+    Public Sub KiwiDecodesTheHeadFrameAndStepTheNextUpToTheLast()
         ' File > Open puts the file's text in the box and calls Kiwi.
-        window.Input.Text = "noise" & vbCrLf & "KIWI 0A3F 0C1E 3C 7" & vbCrLf & "73 KIWI 1234 0001 01 2" & vbCrLf & "KIWI 0000 0000 00 0" & vbCrLf
+        window.Input.Text = "KIWI 0A3F 0C1E 3C 7" & vbCrLf & "73 KIWI 1234 0001 01 2" & vbCrLf & "KIWI 0000 0000 00 0"
         window.Kiwi()
 
         Assert.Equal("0A3F", window.Data1.Text)
@@ -119,6 +119,12 @@ Public Class CWBeaconTests
         Assert.Equal("01", window.Data3.Text)
         Assert.Equal("2", window.Data4.Text)
         Assert.Equal("17.19", window.BatteryV.Text)
+
+        window.FrameStep.PerformClick()
+
+        Assert.Equal("0000", window.Data1.Text)
+        Assert.Equal("00", window.Data3.Text)
+        Assert.Equal("0", window.Data4.Text)
     End Sub
 
     <Fact>
