@@ -524,12 +524,12 @@ BinConvertTT:
 
     Public Sub Decode()
 
-        ' Data #1 and #2 must hold at least four characters and Data #3 at least two, or Substring
-        ' throws. Whether they are hex digits is checked later, in Convert and BinConvert.
-        H4 = HexInput1.Substring(0, 1)
-        H3 = HexInput1.Substring(1, 1)
-        H2 = HexInput1.Substring(2, 1)
-        H1 = HexInput1.Substring(3, 1)
+        ' Mid gives an empty digit where Data #1 - #3 are empty or short. Convert and BinConvert
+        ' check each digit, so such a field shows "Error" like one that is not hex.
+        H4 = Mid(HexInput1, 1, 1)
+        H3 = Mid(HexInput1, 2, 1)
+        H2 = Mid(HexInput1, 3, 1)
+        H1 = Mid(HexInput1, 4, 1)
         Convert()
         Dim SBE1, BE1, BO1, F As String
         Dim BVdec As Single
@@ -552,10 +552,10 @@ BinConvertTT:
             BatteryV.BackColor = Color.White
         End If
 
-        H4 = HexInput2.Substring(0, 1)
-        H3 = HexInput2.Substring(1, 1)
-        H2 = HexInput2.Substring(2, 1)
-        H1 = HexInput2.Substring(3, 1)
+        H4 = Mid(HexInput2, 1, 1)
+        H3 = Mid(HexInput2, 2, 1)
+        H2 = Mid(HexInput2, 3, 1)
+        H1 = Mid(HexInput2, 4, 1)
         BinConvert()
         Dim T1, T2, T3, T4, PKT1200, TelMode, SW1, SW2 As String
 
@@ -715,8 +715,8 @@ BinConvertTT:
         ' two-digit field so Convert reads it as 00hh, giving a range of 0-255; "3C" gives 60.
         H4 = 0
         H3 = 0
-        H2 = HexInput3.Substring(0, 1)
-        H1 = HexInput3.Substring(1, 1)
+        H2 = Mid(HexInput3, 1, 1)
+        H1 = Mid(HexInput3, 2, 1)
         Convert()
         If DataError = "Error" Then
             Message.Text = "Error"
@@ -755,16 +755,16 @@ BinConvertTT:
     Private Sub PasteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem1.Click
         Input.Paste()
         TLMInput = Input.Text
-        ' The box must now start with a full frame; text shorter than 19 characters makes
-        ' Substring throw. Paste replaces only the current selection, so text around the caret
-        ' stays.
-        HexInput1 = TLMInput.Substring(5, 4)
+        ' The box should now start with a full frame; where it is shorter than 19 characters, Mid
+        ' leaves the missing fields short and Decode shows them as "Error". Paste replaces only
+        ' the current selection, so text around the caret stays.
+        HexInput1 = Mid(TLMInput, 6, 4)
         Data1.Text = HexInput1
-        HexInput2 = TLMInput.Substring(10, 4)
+        HexInput2 = Mid(TLMInput, 11, 4)
         Data2.Text = HexInput2
-        HexInput3 = TLMInput.Substring(15, 2)
+        HexInput3 = Mid(TLMInput, 16, 2)
         Data3.Text = HexInput3
-        HexInput4 = TLMInput.Substring(18, 1)
+        HexInput4 = Mid(TLMInput, 19, 1)
         Data4.Text = HexInput4
         Decode()
 

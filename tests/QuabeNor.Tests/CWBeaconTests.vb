@@ -77,7 +77,7 @@ Public Class CWBeaconTests
     End Sub
 
     <Fact>
-    Public Sub NonHexFieldsShowErrorAndTheNextDecodeReadsCleanly()
+    Public Sub NonHexOrShortFieldsShowErrorAndTheNextDecodeReadsCleanly()
         TypeFrame("0A3G", "0C1Z", "3X", "12")
         window.Decode()
 
@@ -87,6 +87,13 @@ Public Class CWBeaconTests
         Assert.Equal(Color.Red, window.Mode.BackColor)
         Assert.Equal("Error", window.Message.Text)
         Assert.Equal("Error", window.ROMID.Text)
+
+        TypeFrame("0A3", "", "3", "")
+        window.Decode1.PerformClick()
+
+        Assert.Equal("Error", window.BatteryV.Text)
+        Assert.Equal("Error", window.Mode.Text)
+        Assert.Equal("Error", window.Message.Text)
 
         TypeFrame("0A3F", "0C1E", "3C", "7")
         window.Decode()
@@ -135,6 +142,15 @@ Public Class CWBeaconTests
         Assert.Equal("0C1E", window.Data2.Text)
         Assert.Equal("3C", window.Data3.Text)
         AssertFirstFrameDecoded()
+
+        ' Text shorter than a frame fills the fields it reaches; the rest show "Error".
+        window.Input.Text = ""
+        Clipboard.SetText("KIWI 1234")
+        window.PasteToolStripMenuItem1.PerformClick()
+
+        Assert.Equal("1234", window.Data1.Text)
+        Assert.Equal("17.19", window.BatteryV.Text)
+        Assert.Equal("Error", window.Mode.Text)
     End Sub
 
     <Fact>
