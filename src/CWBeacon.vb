@@ -499,7 +499,7 @@ BinConvertTT:
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
 
         If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            Dim filestream As New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open)
+            Dim filestream As New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
             Dim StreamReader As New System.IO.StreamReader(filestream)
             TLMInput = StreamReader.ReadToEnd
             StreamReader.Dispose()
