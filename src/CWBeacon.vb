@@ -867,8 +867,15 @@ KIWITT:
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
-        ' All results are drawn on a single page inside the margin box; HasMorePages is never set.
-        e.Graphics.DrawString(AllResults, Me.Font, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
+        ' The results are drawn inside the margin box, the whole lines that fit on each page, and
+        ' PrintFrom keeps where the next page starts.
+        Static PrintFrom As Integer
+        Dim Fitted, Lines As Integer
+        e.Graphics.MeasureString(AllResults.Substring(PrintFrom), Me.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, Fitted, Lines)
+        e.Graphics.DrawString(AllResults.Substring(PrintFrom), Me.Font, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
+        PrintFrom = PrintFrom + Fitted
+        e.HasMorePages = PrintFrom < Len(AllResults)
+        If Not e.HasMorePages Then PrintFrom = 0
 
     End Sub
 
