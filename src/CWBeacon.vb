@@ -871,8 +871,9 @@ KIWITT:
         ' PrintFrom keeps where the next page starts.
         Static PrintFrom As Integer
         Dim Fitted, Lines As Integer
-        e.Graphics.MeasureString(AllResults.Substring(PrintFrom), Me.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, Fitted, Lines)
-        e.Graphics.DrawString(AllResults.Substring(PrintFrom), Me.Font, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
+        Dim Rest As String = AllResults.Substring(PrintFrom)
+        e.Graphics.MeasureString(Rest, Me.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, Fitted, Lines)
+        e.Graphics.DrawString(Rest, Me.Font, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
         PrintFrom = PrintFrom + Fitted
         e.HasMorePages = PrintFrom < Len(AllResults)
         If Not e.HasMorePages Then PrintFrom = 0
